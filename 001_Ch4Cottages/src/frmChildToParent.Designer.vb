@@ -225,13 +225,13 @@ Partial Class frmChildToParent
         '
         'cboLastName
         '
-        Me.cboLastName.DataSource = Me.DsRoomsGuests1
-        Me.cboLastName.DisplayMember = "Guests.Last Name"
+        Me.cboLastName.DataSource = Me.DsRoomsGuests1.Guests
+        Me.cboLastName.DisplayMember = "Last Name"
         Me.cboLastName.Location = New System.Drawing.Point(88, 16)
         Me.cboLastName.Name = "cboLastName"
         Me.cboLastName.Size = New System.Drawing.Size(112, 21)
         Me.cboLastName.TabIndex = 1
-        Me.cboLastName.ValueMember = "Guests.Phone"
+        Me.cboLastName.ValueMember = "Phone"
         '
         'Label1
         '

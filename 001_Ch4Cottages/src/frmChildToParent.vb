@@ -14,6 +14,7 @@ Public Class frmChildToParent
     Private Sub frmChildToParent_Load(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles MyBase.Load
 
+        conRoomReser.ConnectionString = ConfigurationManager.ConnectionStrings("Cottages").ConnectionString
         'Fill holds the data in DsRoomsGuests1
         daRooms.Fill(DsRoomsGuests1)
         daGuests.Fill(DsRoomsGuests1)

@@ -220,13 +220,13 @@ Partial Class frmParentToChild
         '
         'cboRoom
         '
-        Me.cboRoom.DataSource = Me.DsRoomsGuests1
-        Me.cboRoom.DisplayMember = "Rooms.Room"
+        Me.cboRoom.DataSource = Me.DsRoomsGuests1.Rooms
+        Me.cboRoom.DisplayMember = "Room"
         Me.cboRoom.Location = New System.Drawing.Point(88, 16)
         Me.cboRoom.Name = "cboRoom"
         Me.cboRoom.Size = New System.Drawing.Size(112, 21)
         Me.cboRoom.TabIndex = 1
-        Me.cboRoom.ValueMember = "Rooms.Room"
+        Me.cboRoom.ValueMember = "Room"
         '
         'Label1
         '

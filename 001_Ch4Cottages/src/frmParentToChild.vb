@@ -18,6 +18,7 @@ Public Class frmParentToChild
 
     Private Sub frmChildToParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        conRoomReser.ConnectionString = ConfigurationManager.ConnectionStrings("Cottages").ConnectionString
         daRooms.Fill(DsRoomsGuests1)
         daGuests.Fill(DsRoomsGuests1)
         ' Clears the automatic first-row selection. The flag is set only afterwards, so this

@@ -71,13 +71,13 @@ Partial Class frmReservations
 		'
 		'cboRooms
 		'
-		Me.cboRooms.DataSource = Me.DsRoomList1
-		Me.cboRooms.DisplayMember = "Rooms.Room"
+		Me.cboRooms.DataSource = Me.DsRoomList1.Tables("Rooms")
+		Me.cboRooms.DisplayMember = "Room"
 		Me.cboRooms.Location = New System.Drawing.Point(64, 16)
 		Me.cboRooms.Name = "cboRooms"
 		Me.cboRooms.Size = New System.Drawing.Size(120, 21)
 		Me.cboRooms.TabIndex = 0
-		Me.cboRooms.ValueMember = "Rooms.Room"
+		Me.cboRooms.ValueMember = "Room"
 		'
 		'DsRoomList1
 		'

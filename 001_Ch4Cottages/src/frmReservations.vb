@@ -24,6 +24,7 @@ Public Class frmReservations
 
 	Private Sub frmReservations_Load(ByVal sender As System.Object, _
 	  ByVal e As System.EventArgs) Handles MyBase.Load
+		Me.conRoomReser.ConnectionString = ConfigurationManager.ConnectionStrings("Cottages").ConnectionString
 		' Load the list of rooms in the combo box.
 		Me.daRoomList.Fill(Me.DsRoomList1)
 

@@ -10,6 +10,7 @@ Public Class frmRoomBeds
     End Sub
 
     Private Sub frmRoomBeds_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.conRoomBeds.ConnectionString = ConfigurationManager.ConnectionStrings("Cottages").ConnectionString
         ' Each Fill opens and closes the connection itself; mappings pick the target table.
         Me.daBeds.Fill(DsRoomBeds1)
         Me.daRooms.Fill(DsRoomBeds1)

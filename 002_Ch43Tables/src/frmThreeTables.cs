@@ -438,13 +438,13 @@ namespace Ch4_3_Tables
 			//
 			//cboAuthors
 			//
-			this.cboAuthors.DataSource = this.DsAuthorsTitles1;
-			this.cboAuthors.DisplayMember = "authors.au_lname";
+			this.cboAuthors.DataSource = this.DsAuthorsTitles1.authors;
+			this.cboAuthors.DisplayMember = "au_lname";
 			this.cboAuthors.Location = new System.Drawing.Point(128, 16);
 			this.cboAuthors.Name = "cboAuthors";
 			this.cboAuthors.Size = new System.Drawing.Size(121, 21);
 			this.cboAuthors.TabIndex = 1;
-			this.cboAuthors.ValueMember = "authors.au_id";
+			this.cboAuthors.ValueMember = "au_id";
 			//
 			//Label1
 			//
