@@ -87,24 +87,9 @@ namespace System.Data.OleDb
 		}
 	}
 
+	// DbDataAdapter's own command properties, Fill and table mappings do the work.
 	public class OleDbDataAdapter : DbDataAdapter
 	{
-		public new OleDbCommand SelectCommand {
-			get { return (OleDbCommand) base.SelectCommand; }
-			set { base.SelectCommand = value; }
-		}
-		public new OleDbCommand InsertCommand {
-			get { return (OleDbCommand) base.InsertCommand; }
-			set { base.InsertCommand = value; }
-		}
-		public new OleDbCommand UpdateCommand {
-			get { return (OleDbCommand) base.UpdateCommand; }
-			set { base.UpdateCommand = value; }
-		}
-		public new OleDbCommand DeleteCommand {
-			get { return (OleDbCommand) base.DeleteCommand; }
-			set { base.DeleteCommand = value; }
-		}
 	}
 
 	public class OleDbParameter : DbParameter
