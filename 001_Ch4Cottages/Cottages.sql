@@ -41,3 +41,4 @@ INSERT INTO Guests VALUES ('Okafor', 'Daniel', '9 Spruce Court', 'Concord', 'NH'
 INSERT INTO Guests VALUES ('Trent', 'Marguerite', '301 River Road', 'Portland', 'ME', '04101', '207-555-0112', 'mtrent@mail.example', '2026-09-21', 'Pinecrest');
 INSERT INTO Guests VALUES ('Varga', 'Tomas', '77 Hill Street', 'Albany', 'NY', '12207', '518-555-0190', 'tvarga@mail.example', '2026-05-30', 'Miller''s');
 INSERT INTO Guests VALUES ('Quinlan', 'Rosa', '5 Harbor Way', 'Salem', 'MA', '01970', '978-555-0166', 'rquinlan@mail.example', '2026-10-11', 'Miller''s');
+INSERT INTO Guests VALUES ('Ellery', 'Jonah', '60 Birch Road', 'Keene', 'NH', '03431', '603-555-0125', 'jellery@mail.example', '2025-12-28', NULL);

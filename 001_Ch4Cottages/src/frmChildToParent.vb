@@ -45,7 +45,12 @@ Public Class frmChildToParent
             lblFirstName.Text = CStr(roRow("First Name"))
             roChildRow = roRow.GetParentRow("RoomsGuests")
 
-            lblRoom.Text = CStr(roChildRow("Room"))
+            ' A guest with no room (Room is NULL) has no parent row.
+            If roChildRow Is Nothing Then
+                lblRoom.Text = ""
+            Else
+                lblRoom.Text = CStr(roChildRow("Room"))
+            End If
 
         End If
     End Sub

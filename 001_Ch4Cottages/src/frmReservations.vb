@@ -39,7 +39,8 @@ Public Class frmReservations
 	Private Sub cboRooms_SelectedIndexChanged(ByVal sender As System.Object, _
 	  ByVal e As System.EventArgs) Handles cboRooms.SelectedIndexChanged
 
-		Dim mblnFirst As Boolean = True
+		' Static keeps the flag between picks, so only the first pick fills the DataSet.
+		Static mblnFirst As Boolean = True
 		Dim mdvChoice As New DataView
 		Dim mdvGuests As New DataView
 

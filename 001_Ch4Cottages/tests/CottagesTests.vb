@@ -78,6 +78,22 @@ Public Class CottagesTests
     End Sub
 
     <Fact>
+    Public Sub AnEditInTheGuestsGridStaysWhenAnotherRoomIsPicked()
+        Using frm As New frmReservations()
+            frm.Show()
+            Dim cboRooms As ComboBox = CType(frm.Controls("cboRooms"), ComboBox)
+            Dim dgGuests As DataGrid = CType(frm.Controls("dgGuests"), DataGrid)
+            Pick(cboRooms, "Lakeview")
+            Dim drvGuest As DataRowView = CType(dgGuests.DataSource, DataView)(0)
+            drvGuest("First Name") = "Irene Ann"
+            drvGuest.EndEdit()
+            Pick(cboRooms, "Pinecrest")
+            Pick(cboRooms, "Lakeview")
+            Assert.Equal("Irene Ann", CType(dgGuests.DataSource, DataView)(0)("First Name"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ChoosingAGuestShowsFirstNameAndRoom()
         Using frm As New frmChildToParent()
             frm.Show()
@@ -86,6 +102,10 @@ Public Class CottagesTests
             Pick(CType(frm.Controls("cboLastName"), ComboBox), "Trent")
             Assert.Equal("Marguerite", frm.Controls("lblFirstName").Text)
             Assert.Equal("Pinecrest", frm.Controls("lblRoom").Text)
+            ' A guest with no room shows the first name and no room.
+            Pick(CType(frm.Controls("cboLastName"), ComboBox), "Ellery")
+            Assert.Equal("Jonah", frm.Controls("lblFirstName").Text)
+            Assert.Equal("", frm.Controls("lblRoom").Text)
         End Using
     End Sub
 
