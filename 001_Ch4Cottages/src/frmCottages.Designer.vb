@@ -18,7 +18,7 @@ Partial Public Class frmCottages
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.btnRoomsByBeds = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnReservations = New System.Windows.Forms.Button()
         Me.btnExit = New System.Windows.Forms.Button()
         Me.btnGuestRoom = New System.Windows.Forms.Button()
         Me.btnFindGuests = New System.Windows.Forms.Button()
@@ -32,13 +32,13 @@ Partial Public Class frmCottages
         Me.btnRoomsByBeds.TabIndex = 0
         Me.btnRoomsByBeds.Text = "Roo&ms By Beds"
         '
-        'Button1
+        'btnReservations
         '
-        Me.Button1.Location = New System.Drawing.Point(16, 48)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(120, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Room Reser&vations"
+        Me.btnReservations.Location = New System.Drawing.Point(16, 48)
+        Me.btnReservations.Name = "btnReservations"
+        Me.btnReservations.Size = New System.Drawing.Size(120, 23)
+        Me.btnReservations.TabIndex = 1
+        Me.btnReservations.Text = "Room Reser&vations"
         '
         'btnExit
         '
@@ -71,7 +71,7 @@ Partial Public Class frmCottages
         Me.Controls.Add(Me.btnFindGuests)
         Me.Controls.Add(Me.btnGuestRoom)
         Me.Controls.Add(Me.btnExit)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnReservations)
         Me.Controls.Add(Me.btnRoomsByBeds)
         Me.Name = "frmCottages"
         Me.Text = "Cottage Information System"
@@ -80,7 +80,7 @@ Partial Public Class frmCottages
     End Sub
 
     Friend WithEvents btnRoomsByBeds As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnReservations As System.Windows.Forms.Button
     Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents btnGuestRoom As System.Windows.Forms.Button
     Friend WithEvents btnFindGuests As System.Windows.Forms.Button

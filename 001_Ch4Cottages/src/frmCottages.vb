@@ -20,7 +20,7 @@ Public Class frmCottages
         ' ShowDialog keeps this menu blocked until the dialog closes.
         frm.ShowDialog()
     End Sub
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnReservations_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReservations.Click
         Dim frm As New frmReservations
         frm.ShowDialog()
     End Sub
