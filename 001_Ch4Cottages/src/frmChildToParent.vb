@@ -31,7 +31,7 @@ Public Class frmChildToParent
         'Declaring local variables
         Dim strPhone As String
         Dim roRow As DataRow
-        Dim roChildRow As DataRow
+        Dim roParentRow As DataRow
 
         If mblnListLoaded Then
             ' SelectedValue is the guest's Phone, the ValueMember key.
@@ -43,13 +43,13 @@ Public Class frmChildToParent
 
             'Set Text properties
             lblFirstName.Text = CStr(roRow("First Name"))
-            roChildRow = roRow.GetParentRow("RoomsGuests")
+            roParentRow = roRow.GetParentRow("RoomsGuests")
 
             ' A guest with no room (Room is NULL) has no parent row.
-            If roChildRow Is Nothing Then
+            If roParentRow Is Nothing Then
                 lblRoom.Text = ""
             Else
-                lblRoom.Text = CStr(roChildRow("Room"))
+                lblRoom.Text = CStr(roParentRow("Room"))
             End If
 
         End If

@@ -16,7 +16,7 @@ Public Class frmParentToChild
 
     End Sub
 
-    Private Sub frmChildToParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmParentToChild_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         conRoomReser.ConnectionString = ConfigurationManager.ConnectionStrings("Cottages").ConnectionString
         daRooms.Fill(DsRoomsGuests1)
@@ -28,25 +28,25 @@ Public Class frmParentToChild
 
     End Sub
 
-    Private Sub cboLastName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRoom.SelectedIndexChanged
+    Private Sub cboRoom_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRoom.SelectedIndexChanged
         If mblnListLoaded Then
             Dim drChildRows() As DataRow
-            Dim drGuestNameRows As DataRow
-            Dim droneGuest As DataRow
+            Dim drRoomRow As DataRow
+            Dim drGuest As DataRow
             Dim strFName As String
             Dim strLName As String
             Dim strFullName As String
 
-            Dim strLN As String = CType(cboRoom.SelectedValue, String)
+            Dim strRoom As String = CType(cboRoom.SelectedValue, String)
 
             Try
-                drGuestNameRows = DsRoomsGuests1.Rooms.FindByRoom(strLN)
-                drChildRows = drGuestNameRows.GetChildRows("RoomsGuests")
+                drRoomRow = DsRoomsGuests1.Rooms.FindByRoom(strRoom)
+                drChildRows = drRoomRow.GetChildRows("RoomsGuests")
                 ' Cleared only after the room lookup succeeds, so a failed lookup leaves the
                 ' previous names listed.
                 lstGuestNames.Items.Clear()
-                For Each droneGuest In drChildRows
-                    With droneGuest
+                For Each drGuest In drChildRows
+                    With drGuest
                         strFName = CType(.Item("First Name"), String)
                         strLName = CType(.Item("Last Name"), String)
                         strFullName = strFName + " " + strLName

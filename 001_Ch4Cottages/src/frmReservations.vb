@@ -41,8 +41,8 @@ Public Class frmReservations
 
 		' Static keeps the flag between picks, so only the first pick fills the DataSet.
 		Static mblnFirst As Boolean = True
-		Dim mdvChoice As New DataView
-		Dim mdvGuests As New DataView
+		Dim dvChoice As New DataView
+		Dim dvGuests As New DataView
 
 		    ' Once the list is loaded, the user can change the selection so
 		    ' that this event is raised.
@@ -58,7 +58,7 @@ Public Class frmReservations
 
 			' The selection from the combo box is the value of the "Room" column
 			' of a row in the "Rooms" table.
-			With mdvChoice
+			With dvChoice
 				.Table = Me.DsRoomsGuests1.Rooms
 				' Single quotes are doubled so the room value stays one string literal in the
 				' filter, so O'Neil becomes 'O''Neil'.
@@ -66,15 +66,15 @@ Public Class frmReservations
 					Me.cboRooms.SelectedValue.ToString.Replace("'", "''") & "'"
 			End With
 
-			Me.dgRoom.DataSource = mdvChoice
+			Me.dgRoom.DataSource = dvChoice
 
-			With mdvGuests
+			With dvGuests
 				.Table = Me.DsRoomsGuests1.Guests
 				.RowFilter = "Room = '" & _
 					Me.cboRooms.SelectedValue.ToString.Replace("'", "''") & "'"
 			End With
 
-			Me.dgGuests.DataSource = mdvGuests
+			Me.dgGuests.DataSource = dvGuests
 		End If
 	End Sub
 
