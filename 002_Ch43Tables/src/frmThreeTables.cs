@@ -523,19 +523,14 @@ namespace Ch4_3_Tables
 				//Clear list
 				this.lstTitles.Items.Clear();
 				//Find selected author
-				DataRow drAuthor = this.DsAuthorsTitles1.authors.FindByau_id(((string) this.cboAuthors.SelectedValue));
+				DataRow drAuthor = this.DsAuthorsTitles1.authors.FindByau_id((string) this.cboAuthors.SelectedValue);
 				// Change lblFirst to the correct Author's first name
-				System.Object strFirstName = drAuthor["au_fname"];
-				this.lblFirst.Text = ((string)(strFirstName));
+				this.lblFirst.Text = (string) drAuthor["au_fname"];
 				//Load titles list box for each title the author has
 				DataRow[] rwaTitles = drAuthor.GetChildRows("AuthorsInt");
-				System.Object strTitle = null;
-				DataRow rwTitle;
-				foreach (DataRow rwTitle_loopVariable in rwaTitles) {
-					rwTitle = rwTitle_loopVariable;
-					strTitle = rwTitle.GetParentRow("TitlesInt")["title"];
+				foreach (DataRow rwTitle in rwaTitles) {
 					//Add title to the Titles List Box
-					this.lstTitles.Items.Add(((string)(strTitle)));
+					this.lstTitles.Items.Add((string) rwTitle.GetParentRow("TitlesInt")["title"]);
 				}
 			}
 		}
